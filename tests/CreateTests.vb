@@ -1,7 +1,7 @@
 Public Class CreateTests
 
     ' Makes an empty folder under the temp folder.
-    Private Shared Function NewFolder() As String
+    Friend Shared Function NewFolder() As String
         Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
     End Function
 

@@ -21,7 +21,7 @@ Public Class FormTests
 
     <Fact>
     Public Sub DirExistsIsTrueOnlyForAFolder()
-        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim folder = CreateTests.NewFolder()
         Dim file = Path.Combine(folder, "a.bin")
         IO.File.WriteAllText(file, "a")
         Using f As New frmMain
