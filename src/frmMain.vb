@@ -404,12 +404,12 @@ L0:
     End Sub
 
     Private Sub chkUTF8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUTF8.CheckedChanged
-        txtInfoAuth.Refresh()
-        txtInfoVer.Refresh()
-        txtInfoTitle.Refresh()
-        txtInfoGenre.Refresh()
-        txtInfoLang.Refresh()
-        txtInfoWeb.Refresh()
-        txtInfoDesc.Refresh()
+        txtInfoAuth_TextChanged(sender, e)
+        txtInfoVer_TextChanged(sender, e)
+        txtInfoTitle_TextChanged(sender, e)
+        txtInfoGenre_TextChanged(sender, e)
+        txtInfoLang_TextChanged(sender, e)
+        txtInfoWeb_TextChanged(sender, e)
+        txtInfoDesc_TextChanged(sender, e)
     End Sub
 End Class
