@@ -26,8 +26,10 @@ L0:
 
     Private Function SafeArg(ByVal Value As String) As String
         ' Every argument is wrapped in double quotes on the php command line, so a quote inside a
-        ' value would end that argument early; all quotes are removed.
-        Return Replace(Value, """", "")
+        ' value would end that argument early; all quotes are removed. A backslash just before the
+        ' closing quote would escape it, so trailing backslashes are doubled.
+        Value = Replace(Value, """", "")
+        Return Value & New String("\"c, Value.Length - Value.TrimEnd("\"c).Length)
     End Function
 
     '''Form Events
