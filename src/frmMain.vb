@@ -209,6 +209,7 @@ L0:
             ' CRLF for display.
             ConsoleOut = Replace(myProc.StandardOutput.ReadToEnd(), vbLf, vbCrLf)
             myProc.WaitForExit()
+            myProc.Dispose()
             frmWait.Hide()
             Me.Enabled = True
             ' Removed after every run, so details from this patch cannot leak into a later run
