@@ -124,8 +124,8 @@ L0:
         mystring = cmbFormat.Text
         ' Keeps the first four characters of the format entry, which hold the code padded to four.
         ' For example, "raw  - Raw Binary File" gives "raw " and then "raw" after Trim, and "snes
-        ' - ..." gives "snes". The combo text must be at least four characters long.
-        mystring = mystring.Substring(0, 4)
+        ' - ..." gives "snes". A shorter typed code, such as "gb", is padded first.
+        mystring = mystring.PadRight(4).Substring(0, 4)
         mystring = mystring.Trim
         If txtSrcPath.Text.Length > 0 And txtModPath.Text.Length > 0 And txtOutPath.Text.Length > 0 Then
             ' This passes only when both paths are existing files or both are existing folders. A

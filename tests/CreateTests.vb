@@ -42,7 +42,7 @@ Public Class CreateTests
         File.WriteAllText(Path.Combine(modified, "b.bin"), "new")
         Dim output = Path.Combine(NewFolder(), "out.rup")
         Using f As New frmMain
-            f.cmbFormat.Text = "gb   - Game Boy/Game Boy Color/Game Boy Advance"
+            f.cmbFormat.Text = "gb"
             Create(f, source & "\", modified & "\", output)
             Assert.Equal("FORMAT gb" & vbLf & "FILE 3 a.bin" & vbLf & "00000002 64" & vbLf & "FILE 3 b.bin" & vbLf & "00000000 6e6577" & vbLf, File.ReadAllText(output))
             Assert.Contains("b.bin: new file, 3 bytes", ConsoleOut)
