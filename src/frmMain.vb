@@ -175,12 +175,12 @@ L0:
                     ' 2009, 03 and 07 become "20090307". Description line breaks become a literal
                     ' \n so the text stays on the eighth line. With no encoding given, this
                     ' overload writes UTF-8.
-                    My.Computer.FileSystem.WriteAllText(NinjaFolder & "\php\info.txt", txtInfoAuth.Text & vbCrLf & txtInfoVer.Text & vbCrLf & txtInfoTitle.Text & vbCrLf & txtInfoGenre.Text & vbCrLf & txtInfoLang.Text & vbCrLf & txtInfoDateYear.Text & txtInfoDateMonth.Text & txtInfoDateDay.Text & vbCrLf & txtInfoWeb.Text & vbCrLf & Replace(txtInfoDesc.Text, vbCrLf, "\n"), True)
+                    My.Computer.FileSystem.WriteAllText(NinjaFolder & "\php\info.txt", txtInfoAuth.Text & vbCrLf & txtInfoVer.Text & vbCrLf & txtInfoTitle.Text & vbCrLf & txtInfoGenre.Text & vbCrLf & txtInfoLang.Text & vbCrLf & txtInfoDateYear.Text & txtInfoDateMonth.Text & txtInfoDateDay.Text & vbCrLf & txtInfoWeb.Text & vbCrLf & Replace(Replace(txtInfoDesc.Text, vbCrLf, "\n"), vbLf, "\n"), True)
 
                 Else
                     ' Encoding.Default is the system ANSI codepage. This matches the byte counters
                     ' shown when UTF-8 is unchecked.
-                    My.Computer.FileSystem.WriteAllText(NinjaFolder & "\php\info.txt", txtInfoAuth.Text & vbCrLf & txtInfoVer.Text & vbCrLf & txtInfoTitle.Text & vbCrLf & txtInfoGenre.Text & vbCrLf & txtInfoLang.Text & vbCrLf & txtInfoDateYear.Text & txtInfoDateMonth.Text & txtInfoDateDay.Text & vbCrLf & txtInfoWeb.Text & vbCrLf & Replace(txtInfoDesc.Text, vbCrLf, "\n"), True, Encoding.Default)
+                    My.Computer.FileSystem.WriteAllText(NinjaFolder & "\php\info.txt", txtInfoAuth.Text & vbCrLf & txtInfoVer.Text & vbCrLf & txtInfoTitle.Text & vbCrLf & txtInfoGenre.Text & vbCrLf & txtInfoLang.Text & vbCrLf & txtInfoDateYear.Text & txtInfoDateMonth.Text & txtInfoDateDay.Text & vbCrLf & txtInfoWeb.Text & vbCrLf & Replace(Replace(txtInfoDesc.Text, vbCrLf, "\n"), vbLf, "\n"), True, Encoding.Default)
 
                 End If
             End If

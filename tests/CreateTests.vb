@@ -24,10 +24,12 @@ Public Class CreateTests
         Dim output = Path.Combine(folder, "out.rup")
         Using f As New frmMain
             f.txtInfoTitle.Text = "Tést"
+            f.txtInfoDesc.Text = "one" & Environment.NewLine & "two"
             Create(f, Path.Combine(folder, "old.bin"), Path.Combine(folder, "new.bin"), output)
             Assert.True(File.Exists(output))
             Assert.Contains("new.bin: 2 bytes changed", ConsoleOut)
             Assert.Contains("Title: Tést", ConsoleOut)
+            Assert.Contains("Description: one\ntwo", ConsoleOut)
             Assert.Equal(ConsoleOut, Application.OpenForms.OfType(Of Messages)().Single().txtOutput.Text)
             Assert.False(File.Exists(NinjaFolder & "/php/info.txt"))
         End Using
