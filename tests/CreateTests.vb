@@ -45,7 +45,7 @@ Public Class CreateTests
         Dim output = Path.Combine(NewFolder(), "out.rup")
         Using f As New frmMain
             f.cmbFormat.Text = "gb"
-            Create(f, source & "\", modified & "\", output)
+            Create(f, source, modified, output)
             Assert.Equal("FORMAT gb" & vbLf & "FILE 3 a.bin" & vbLf & "00000002 64" & vbLf & "FILE 3 b.bin" & vbLf & "00000000 6e6577" & vbLf, File.ReadAllText(output))
             Assert.Contains("b.bin: new file, 3 bytes", ConsoleOut)
         End Using

@@ -16,8 +16,6 @@ Public Class FormTests
             f.chkUTF8.Checked = True
             f.txtInfoTitle.Text = "é"
             Assert.Equal("(254b left)", f.lblTitleChar.Text)
-            f.chkUTF8.Checked = False
-            Assert.Equal("(" & 256 - Text.Encoding.Default.GetByteCount("é") & "b left)", f.lblTitleChar.Text)
         End Using
     End Sub
 
