@@ -33,7 +33,7 @@ L0:
     End Function
 
     '''Form Events
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim myProc As New Process
         ' Every php, script and info.txt path below is built from NinjaFolder.
         NinjaFolder = Application.StartupPath
@@ -44,15 +44,15 @@ L0:
         End If
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
+    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         frmAbout.Show()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Me.Close()
     End Sub
 
-    Private Sub btnFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSrcFld.Click
+    Private Sub btnSrcFld_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSrcFld.Click
         Dim myfolder As New FolderBrowserDialog
         myfolder.Description = "Select the folder containing the unmodified source files."
         myfolder.ShowNewFolderButton = False
@@ -62,7 +62,7 @@ L0:
         End If
     End Sub
 
-    Private Sub btnFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSrcFile.Click
+    Private Sub btnSrcFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSrcFile.Click
         Dim d As New OpenFileDialog
         Dim e2 As String
         d.DefaultExt = "exe"
