@@ -118,15 +118,15 @@ L0:
     End Sub
 
     Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
-        Dim mystring As String
+        Dim formatCode As String
         Dim result As MsgBoxResult
         Dim console As String
-        mystring = cmbFormat.Text
+        formatCode = cmbFormat.Text
         ' Keeps the first four characters of the format entry, which hold the code padded to four.
         ' For example, "raw  - Raw Binary File" gives "raw " and then "raw" after Trim, and "snes
         ' - ..." gives "snes". A shorter typed code, such as "gb", is padded first.
-        mystring = mystring.PadRight(4).Substring(0, 4)
-        mystring = mystring.Trim
+        formatCode = formatCode.PadRight(4).Substring(0, 4)
+        formatCode = formatCode.Trim
         If txtSrcPath.Text.Length > 0 And txtModPath.Text.Length > 0 And txtOutPath.Text.Length > 0 Then
             ' This passes only when both paths are existing files or both are existing folders. A
             ' file paired with a folder, or any missing path, is rejected.
@@ -194,9 +194,9 @@ L0:
                 ' The argument order is script, source, modified, output, format code, and the
                 ' info file path if present. The format code is not quoted, since the listed codes
                 ' have no spaces after Trim.
-                myProc.StartInfo.Arguments = """" & NinjaFolder & "\php\ninja2.php"" """ & SafeArg(txtSrcPath.Text) & """ """ & SafeArg(txtModPath.Text) & """ """ & SafeArg(txtOutPath.Text) & """ " & SafeArg(mystring) & " """ & NinjaFolder & "\php\info.txt"""
+                myProc.StartInfo.Arguments = """" & NinjaFolder & "\php\ninja2.php"" """ & SafeArg(txtSrcPath.Text) & """ """ & SafeArg(txtModPath.Text) & """ """ & SafeArg(txtOutPath.Text) & """ " & SafeArg(formatCode) & " """ & NinjaFolder & "\php\info.txt"""
             Else
-                myProc.StartInfo.Arguments = """" & NinjaFolder & "\php\ninja2.php"" """ & SafeArg(txtSrcPath.Text) & """ """ & SafeArg(txtModPath.Text) & """ """ & SafeArg(txtOutPath.Text) & """ " & SafeArg(mystring)
+                myProc.StartInfo.Arguments = """" & NinjaFolder & "\php\ninja2.php"" """ & SafeArg(txtSrcPath.Text) & """ """ & SafeArg(txtModPath.Text) & """ """ & SafeArg(txtOutPath.Text) & """ " & SafeArg(formatCode)
             End If
             ' UseShellExecute must be False for standard output to be redirected.
             myProc.StartInfo.UseShellExecute = False
