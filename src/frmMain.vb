@@ -34,7 +34,6 @@ L0:
 
     '''Form Events
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim myProc As New Process
         ' Every php, script and info.txt path below is built from NinjaFolder.
         NinjaFolder = Application.StartupPath
         ' Create passes info.txt to the script whenever the file exists and appends to it when
@@ -64,15 +63,13 @@ L0:
 
     Private Sub btnSrcFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSrcFile.Click
         Dim d As New OpenFileDialog
-        Dim e2 As String
         d.DefaultExt = "exe"
         d.Filter = "Most Common File Types|*.exe;*.dll;*.nes;*.fam;*.fds;*.smc;*.swc;*.fig;*.sfc;*.mgd;*.ufo;*.gd3;*.gd7;*.dx2;*.gb;*.gbc;*.gba;*.v64;*.z64;*.sms;*.gg;*.smd;*.bin;*.pce;*.ws;*.wsc;*.ngp;*.lnx;*.125;*.144;*.fdi;*.hdi;*.hdm;*.dcp;*.dd6;*.dd9;*.ddb;*.hdb;*.dcu;*.dim;*.disk;*.d77;*.d88;*.dup;*.dbs;*.vfd;*.fil;*.h01;*.hd4;*.hd5;*.hd9;*.hdf;*.2d;*.2dd;*.2hd;*.nfd;*.xdf;*.tfd;*.vfl;*.vfz;*.fdd;*.fim;*.fix|Executable Files (*.exe;*.dll)|*.exe;*.dll|Nintendo (*.nes;*.fam;*.fds)|*.nes;*.fam;*.fds|Super Nintendo (*.smc;*.swc;*.fig;*.sfc;*.mgd;*.ufo;*.gd3;*.gd7;*.dx2)|*.smc;*.swc;*.fig;*.sfc;*.mgd;*.ufo;*.gd3;*.gd7;*.dx2|Nintendo Game Boy (*.gb;*.gbc;*.gba)|*.gb;*.gbc;*.gba|Nintendo 64 (*.v64;*.z64)|*.v64;*.z64|Sega Master System (*.sms)|*.sms|Sega Game Gear (*.gg)|*.gg|Sega Megadrive ROMs (*.smd;*.bin)|*.smd;*.bin|NEC PC-Engine (*.pce)|*.pce|Bandai Wonderswan (*.ws;*.wsc)|*.ws;*.wsc|SNK Neo Geo Pocket (*.ngp)|*.ngp|Atari Lynx (*.lnx)|*.lnx|Disk Image Files (*.125;*.144;*.fdi;*.hdi;*.hdm;*.dcp;*.dd6;*.dd9;*.ddb;*.hdb;*.dcu;*.dim;*.disk;*.d77;*.d88;*.dup;*.dbs;*.vfd;*.fil;*.h01;*.hd4;*.hd5;*.hd9;*.hdf;*.2d;*.2dd;*.2hd;*.nfd;*.xdf;*.tfd;*.vfl;*.vfz;*.fdd;*.fim;*.fix)|*.125;*.144;*.fdi;*.hdi;*.hdm;*.dcp;*.dd6;*.dd9;*.ddb;*.hdb;*.dcu;*.dim;*.disk;*.d77;*.d88;*.dup;*.dbs;*.vfd;*.fil;*.h01;*.hd4;*.hd5;*.hd9;*.hdf;*.2d;*.2dd;*.2hd;*.nfd;*.xdf;*.tfd;*.vfl;*.vfz;*.fdd;*.fim;*.fix|All files (*.*)|*.*"
         d.ShowDialog()
         ' A cancelled dialog leaves FileNames empty, so the text box keeps its old value.
         If d.FileNames.Length > 0 Then
             For Each file As String In d.FileNames
-                e2 = file
-                txtSrcPath.Text = e2
+                txtSrcPath.Text = file
             Next
         End If
 
@@ -80,14 +77,12 @@ L0:
 
     Private Sub btnPatchFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPatchFile.Click
         Dim d As New SaveFileDialog
-        Dim e2 As String
         d.Filter = "NINJA 2.0 Patch (*.rup)|*.rup|All Files (*.*)|*.*"
         d.ShowDialog()
         ' A cancelled dialog leaves FileNames empty, so the output path is left unchanged.
         If d.FileNames.Length > 0 Then
             For Each file As String In d.FileNames
-                e2 = file
-                txtOutPath.Text = e2
+                txtOutPath.Text = file
             Next
         End If
     End Sub
@@ -104,14 +99,12 @@ L0:
 
     Private Sub btnModFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModFile.Click
         Dim d As New OpenFileDialog
-        Dim e2 As String
         d.DefaultExt = "exe"
         d.Filter = "Most Common File Types|*.exe;*.dll;*.nes;*.fam;*.fds;*.smc;*.swc;*.fig;*.sfc;*.mgd;*.ufo;*.gd3;*.gd7;*.dx2;*.gb;*.gbc;*.gba;*.v64;*.z64;*.sms;*.gg;*.smd;*.bin;*.pce;*.ws;*.wsc;*.ngp;*.lnx;*.125;*.144;*.fdi;*.hdi;*.hdm;*.dcp;*.dd6;*.dd9;*.ddb;*.hdb;*.dcu;*.dim;*.disk;*.d77;*.d88;*.dup;*.dbs;*.vfd;*.fil;*.h01;*.hd4;*.hd5;*.hd9;*.hdf;*.2d;*.2dd;*.2hd;*.nfd;*.xdf;*.tfd;*.vfl;*.vfz;*.fdd;*.fim;*.fix|Executable Files (*.exe;*.dll)|*.exe;*.dll|Nintendo (*.nes;*.fam;*.fds)|*.nes;*.fam;*.fds|Super Nintendo (*.smc;*.swc;*.fig;*.sfc;*.mgd;*.ufo;*.gd3;*.gd7;*.dx2)|*.smc;*.swc;*.fig;*.sfc;*.mgd;*.ufo;*.gd3;*.gd7;*.dx2|Nintendo Game Boy (*.gb;*.gbc;*.gba)|*.gb;*.gbc;*.gba|Nintendo 64 (*.v64;*.z64)|*.v64;*.z64|Sega Master System (*.sms)|*.sms|Sega Game Gear (*.gg)|*.gg|Sega Megadrive ROMs (*.smd;*.bin)|*.smd;*.bin|NEC PC-Engine (*.pce)|*.pce|Bandai Wonderswan (*.ws;*.wsc)|*.ws;*.wsc|SNK Neo Geo Pocket (*.ngp)|*.ngp|Atari Lynx (*.lnx)|*.lnx|Disk Image Files (*.125;*.144;*.fdi;*.hdi;*.hdm;*.dcp;*.dd6;*.dd9;*.ddb;*.hdb;*.dcu;*.dim;*.disk;*.d77;*.d88;*.dup;*.dbs;*.vfd;*.fil;*.h01;*.hd4;*.hd5;*.hd9;*.hdf;*.2d;*.2dd;*.2hd;*.nfd;*.xdf;*.tfd;*.vfl;*.vfz;*.fdd;*.fim;*.fix)|*.125;*.144;*.fdi;*.hdi;*.hdm;*.dcp;*.dd6;*.dd9;*.ddb;*.hdb;*.dcu;*.dim;*.disk;*.d77;*.d88;*.dup;*.dbs;*.vfd;*.fil;*.h01;*.hd4;*.hd5;*.hd9;*.hdf;*.2d;*.2dd;*.2hd;*.nfd;*.xdf;*.tfd;*.vfl;*.vfz;*.fdd;*.fim;*.fix|All files (*.*)|*.*"
         d.ShowDialog()
         If d.FileNames.Length > 0 Then
             For Each file As String In d.FileNames
-                e2 = file
-                txtModPath.Text = e2
+                txtModPath.Text = file
             Next
         End If
 
@@ -120,7 +113,6 @@ L0:
     Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
         Dim formatCode As String
         Dim result As MsgBoxResult
-        Dim console As String
         formatCode = cmbFormat.Text
         ' Keeps the first four characters of the format entry, which hold the code padded to four.
         ' For example, "raw  - Raw Binary File" gives "raw " and then "raw" after Trim, and "snes
@@ -131,7 +123,7 @@ L0:
             ' This passes only when both paths are existing files or both are existing folders. A
             ' file paired with a folder, or any missing path, is rejected.
             If (Not System.IO.File.Exists(txtSrcPath.Text) Or Not System.IO.File.Exists(txtModPath.Text)) And (Not DirExists(txtModPath.Text) Or Not DirExists(txtSrcPath.Text)) Then
-                Dim Msg, Title, DefaultValue As String
+                Dim Msg, Title As String
                 Dim Style As MsgBoxStyle
                 Msg = "Either the file or folder specified does not exist" & vbCrLf & "or you are trying to compare a file and folder."    ' Set prompt.
                 Style = vbOKOnly    ' Define buttons.
@@ -144,7 +136,7 @@ L0:
                 End If
             End If
             If DirExists(txtOutPath.Text) Then
-                Dim Msg, Title, DefaultValue As String
+                Dim Msg, Title As String
                 Dim Style As MsgBoxStyle
                 Msg = "The file to create must not be a folder!"    ' Set prompt.
                 Style = vbOKOnly    ' Define buttons.
@@ -156,7 +148,7 @@ L0:
             End If
             ' OK continues with the existing file still in place, and Cancel aborts.
             If (System.IO.File.Exists(txtOutPath.Text)) Then
-                Dim Msg, Title, DefaultValue As String
+                Dim Msg, Title As String
                 Dim Style As MsgBoxStyle
                 Msg = "The file you have specified already exists!" & vbCrLf & "If you continue it will be overwritten."    ' Set prompt.
                 Style = vbOKCancel    ' Define buttons.
